@@ -64,6 +64,59 @@ Public Class ImportDataTests
         Assert.Throws(Of ArgumentException)(Sub() Import(file))
     End Sub
 
+    <Fact>
+    Public Sub Button1ListsOnlyThePickedWorkbookAndACancelKeepsIt()
+        Dim rizal = Workbook("Rizal", "Rizal",
+            {"Grade 7", "Rizal", 123456789012.0, "Dela Cruz, Juan", "M", "2012-06-01", Nothing, "Tagum City", "Maria Dela Cruz", "Mother", "Yes"})
+        Dim luna = Workbook("Luna", "Luna",
+            {"Grade 8", "Luna", 223456789012.0, "Reyes, Lito", "M", "2011-12-30", "Apokon", "Tagum City", "Rosa Reyes", "Grandmother", "Yes"})
+        Dim lunaRows = {({"Grade 8", "Luna", "223456789012", "Reyes, Lito", "M", "2011-12-30", "Apokon", "Tagum City", "Rosa Reyes", "Grandmother", "Yes"})}
+
+        Using form As New Form1
+            form.Show()
+            ' An empty cell keeps its column: the cells after it stay under their own headers.
+            Assert.False(ClickButton1(form, rizal))
+            Assert.Equal({({"Grade 7", "Rizal", "123456789012", "Dela Cruz, Juan", "M", "2012-06-01", "", "Tagum City", "Maria Dela Cruz", "Mother", "Yes"})}, Grid(form))
+            ' A second workbook's rows take the place of the first's.
+            Assert.False(ClickButton1(form, luna))
+            Assert.Equal(lunaRows, Grid(form))
+            ' A cancelled dialog reads no workbook: it shows the message and the grid stays.
+            Assert.True(ClickButton1(form, Nothing))
+            Assert.Equal(lunaRows, Grid(form))
+        End Using
+    End Sub
+
+    ' Clicks Button1 and answers what it opens: the file dialog picks file, or is cancelled where
+    ' file is Nothing, and a message box is closed. Gives whether a message box was shown.
+    Private Shared Function ClickButton1(ByVal form As Form1, ByVal file As String) As Boolean
+        Dim shown = False
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(open) open IsNot form AndAlso open.Visible).ToArray()
+                        Dim name = dialog.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown)
+                        If name Is Nothing Then
+                            shown = True
+                            dialog.Close()
+                        ElseIf file Is Nothing Then
+                            dialog.DialogResult = DialogResult.Cancel
+                        Else
+                            name.Text = file
+                            dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open").PerformClick()
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            CType(Member(form, "Button1"), Button).PerformClick()
+        End Using
+        Return shown
+    End Function
+
+    Private Shared Function Grid(ByVal form As Form1) As String()()
+        Return (From item In CType(Member(form, "ListView1"), ListView).Items.Cast(Of ListViewItem)()
+                Select (From field In item.SubItems.Cast(Of ListViewItem.ListViewSubItem)() Select field.Text).ToArray()).ToArray()
+    End Function
+
     ' Sets the text boxes as Button1_Click does for the file picked, keeps the start cell's default,
     ' calls GetInfo and gives each row of excelrowlist as its eleven fields.
     Private Shared Function Import(ByVal file As String) As String()()

@@ -28,12 +28,15 @@ Public Class Form1
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 TextBox1.Text = OpenFileDialog1.FileName
                 TextBox2.Text = Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName)
+            Else
+                TextBox1.Text = Nothing
             End If
             If GetInfo() Then
+                ListView1.Items.Clear()
                 For Each row In excelrowlist
                     Dim item As ListViewItem
                     item = ListView1.Items.Add(row.c1)
-                    item.SubItems.AddRange({row.c2, row.c3, row.c4, row.c5, row.c6, row.c7, row.c8, row.c9, row.c10, row.c11})
+                    item.SubItems.AddRange(Array.ConvertAll({row.c2, row.c3, row.c4, row.c5, row.c6, row.c7, row.c8, row.c9, row.c10, row.c11}, Function(text) If(text, "")))
                 Next
             End If
         Catch ex As Exception
@@ -44,47 +47,50 @@ Public Class Form1
         GetInfo = False
         excelrowlist.Clear()
         Dim x1 As New Excel.ApplicationClass
-        x1.Workbooks.Open(TextBox1.Text)
-        ' The sheet name must equal the workbook's file name without extension, as set into
-        ' TextBox2 above.
-        x1.Sheets(TextBox2.Text).activate()
-        x1.Range(TextBox3.Text).Activate()
+        Try
+            x1.Workbooks.Open(TextBox1.Text)
+            ' The sheet name must equal the workbook's file name without extension, as set into
+            ' TextBox2 above.
+            x1.Sheets(TextBox2.Text).activate()
+            x1.Range(TextBox3.Text).Activate()
 
 
-        ' ExcelRows is a structure, so Add stores a copy and reusing rowtemp leaves earlier rows
-        ' unchanged.
-        Dim rowtemp As New ExcelRows
-        ' Reading ends at the first row whose start cell has neither a value nor text.
-        Do While x1.ActiveCell.Value > Nothing Or x1.ActiveCell.Text > Nothing
-            rowtemp.c1 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c2 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c3 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c4 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c5 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c6 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c7 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c8 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c9 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c10 = x1.ActiveCell.Value
-            x1.ActiveCell.Offset(0, 1).Activate()
-            rowtemp.c11 = x1.ActiveCell.Value
-            excelrowlist.Add(rowtemp)
-            ' Goes one row down and back ten columns, undoing the ten moves right; change both if
-            ' the field count changes.
-            x1.ActiveCell.Offset(1, -10).Activate()
-        Loop
-        x1.Workbooks.Close()
-        x1.Quit()
-        x1 = Nothing
+            ' ExcelRows is a structure, so Add stores a copy and reusing rowtemp leaves earlier rows
+            ' unchanged.
+            Dim rowtemp As New ExcelRows
+            ' Reading ends at the first row whose start cell has neither a value nor text.
+            Do While x1.ActiveCell.Value > Nothing Or x1.ActiveCell.Text > Nothing
+                rowtemp.c1 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c2 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c3 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c4 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c5 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c6 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c7 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c8 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c9 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c10 = x1.ActiveCell.Value
+                x1.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c11 = x1.ActiveCell.Value
+                excelrowlist.Add(rowtemp)
+                ' Goes one row down and back ten columns, undoing the ten moves right; change both if
+                ' the field count changes.
+                x1.ActiveCell.Offset(1, -10).Activate()
+            Loop
+        Finally
+            x1.Workbooks.Close()
+            x1.Quit()
+            x1 = Nothing
+        End Try
         GetInfo = True
     End Function
 End Class

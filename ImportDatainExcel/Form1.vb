@@ -46,50 +46,50 @@ Public Class Form1
     Private Function GetInfo() As Boolean
         GetInfo = False
         excelrowlist.Clear()
-        Dim x1 As New Excel.ApplicationClass
+        Dim xlApp As New Excel.ApplicationClass
         Try
-            x1.Workbooks.Open(TextBox1.Text)
+            xlApp.Workbooks.Open(TextBox1.Text)
             ' The sheet name must equal the workbook's file name without extension, as set into
             ' TextBox2 above.
-            x1.Sheets(TextBox2.Text).activate()
-            x1.Range(TextBox3.Text).Activate()
+            xlApp.Sheets(TextBox2.Text).activate()
+            xlApp.Range(TextBox3.Text).Activate()
 
 
             ' ExcelRows is a structure, so Add stores a copy and reusing rowtemp leaves earlier rows
             ' unchanged.
             Dim rowtemp As New ExcelRows
             ' Reading ends at the first row whose start cell has neither a value nor text.
-            Do While x1.ActiveCell.Value > Nothing Or x1.ActiveCell.Text > Nothing
-                rowtemp.c1 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c2 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c3 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c4 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c5 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c6 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c7 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c8 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c9 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c10 = x1.ActiveCell.Value
-                x1.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c11 = x1.ActiveCell.Value
+            Do While xlApp.ActiveCell.Value > Nothing Or xlApp.ActiveCell.Text > Nothing
+                rowtemp.c1 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c2 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c3 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c4 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c5 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c6 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c7 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c8 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c9 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c10 = xlApp.ActiveCell.Value
+                xlApp.ActiveCell.Offset(0, 1).Activate()
+                rowtemp.c11 = xlApp.ActiveCell.Value
                 excelrowlist.Add(rowtemp)
                 ' Goes one row down and back ten columns, undoing the ten moves right; change both if
                 ' the field count changes.
-                x1.ActiveCell.Offset(1, -10).Activate()
+                xlApp.ActiveCell.Offset(1, -10).Activate()
             Loop
         Finally
-            x1.Workbooks.Close()
-            x1.Quit()
-            x1 = Nothing
+            xlApp.Workbooks.Close()
+            xlApp.Quit()
+            xlApp = Nothing
         End Try
         GetInfo = True
     End Function

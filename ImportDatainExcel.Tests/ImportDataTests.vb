@@ -118,7 +118,7 @@ Public Class ImportDataTests
     End Function
 
     ' Sets the text boxes as Button1_Click does for the file picked, keeps the start cell's default,
-    ' calls GetInfo and gives each row of excelrowlist as its eleven fields.
+    ' calls GetInfo and gives each row of excelrowlist as its eleven fields, in their order.
     Private Shared Function Import(ByVal file As String) As String()()
         Using form As New Form1
             CType(Member(form, "TextBox1"), TextBox).Text = file
@@ -129,7 +129,7 @@ Public Class ImportDataTests
                 ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
             End Try
             Return (From row In CType(Member(form, "excelrowlist"), IEnumerable).Cast(Of Object)()
-                    Select (From field In Enumerable.Range(1, 11) Select CStr(row.GetType().GetField("c" & field).GetValue(row))).ToArray()).ToArray()
+                    Select (From field In row.GetType().GetFields() Select CStr(field.GetValue(row))).ToArray()).ToArray()
         End Using
     End Function
 

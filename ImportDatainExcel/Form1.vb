@@ -8,17 +8,17 @@ Public Class Form1
     ''' the grid's eleven columns.
     ''' </summary>
     Private Structure ExcelRows
-        Dim c1 As String
-        Dim c2 As String
-        Dim c3 As String
-        Dim c4 As String
-        Dim c5 As String
-        Dim c6 As String
-        Dim c7 As String
-        Dim c8 As String
-        Dim c9 As String
-        Dim c10 As String
-        Dim c11 As String
+        Dim GradeLevel As String
+        Dim Section As String
+        Dim LRN As String
+        Dim Name As String
+        Dim Gender As String
+        Dim Birthdate As String
+        Dim BarangayResidence As String
+        Dim MunicipalityCityResidence As String
+        Dim Guardian As String
+        Dim RelationshipToGuardian As String
+        Dim CCT As String
     End Structure
     Dim excelrowlist As New List(Of ExcelRows)
 
@@ -35,8 +35,8 @@ Public Class Form1
                 ListView1.Items.Clear()
                 For Each row In excelrowlist
                     Dim item As ListViewItem
-                    item = ListView1.Items.Add(row.c1)
-                    item.SubItems.AddRange(Array.ConvertAll({row.c2, row.c3, row.c4, row.c5, row.c6, row.c7, row.c8, row.c9, row.c10, row.c11}, Function(text) If(text, "")))
+                    item = ListView1.Items.Add(row.GradeLevel)
+                    item.SubItems.AddRange(Array.ConvertAll({row.Section, row.LRN, row.Name, row.Gender, row.Birthdate, row.BarangayResidence, row.MunicipalityCityResidence, row.Guardian, row.RelationshipToGuardian, row.CCT}, Function(text) If(text, "")))
                 Next
             End If
         Catch ex As Exception
@@ -60,27 +60,27 @@ Public Class Form1
             Dim rowtemp As New ExcelRows
             ' Reading ends at the first row whose start cell has neither a value nor text.
             Do While xlApp.ActiveCell.Value > Nothing Or xlApp.ActiveCell.Text > Nothing
-                rowtemp.c1 = xlApp.ActiveCell.Value
+                rowtemp.GradeLevel = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c2 = xlApp.ActiveCell.Value
+                rowtemp.Section = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c3 = xlApp.ActiveCell.Value
+                rowtemp.LRN = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c4 = xlApp.ActiveCell.Value
+                rowtemp.Name = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c5 = xlApp.ActiveCell.Value
+                rowtemp.Gender = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c6 = xlApp.ActiveCell.Value
+                rowtemp.Birthdate = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c7 = xlApp.ActiveCell.Value
+                rowtemp.BarangayResidence = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c8 = xlApp.ActiveCell.Value
+                rowtemp.MunicipalityCityResidence = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c9 = xlApp.ActiveCell.Value
+                rowtemp.Guardian = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c10 = xlApp.ActiveCell.Value
+                rowtemp.RelationshipToGuardian = xlApp.ActiveCell.Value
                 xlApp.ActiveCell.Offset(0, 1).Activate()
-                rowtemp.c11 = xlApp.ActiveCell.Value
+                rowtemp.CCT = xlApp.ActiveCell.Value
                 excelrowlist.Add(rowtemp)
                 ' Goes one row down and back ten columns, undoing the ten moves right; change both if
                 ' the field count changes.
